@@ -13,12 +13,12 @@ Friend Module Program
         Start.RedirectStandardOutput = True
         Start.StandardOutputEncoding = Encoding.UTF8
         Start.EnvironmentVariables("LANG") = "C.UTF-8"
-        Using Process As Process = Process.Start(Start)
+        Using Running = Process.Start(Start)
             Dim Bytes = Encoding.UTF8.GetBytes(Input)
-            Process.StandardInput.BaseStream.Write(Bytes, 0, Bytes.Length)
-            Process.StandardInput.Close()
-            Dim Output = Process.StandardOutput.ReadToEnd()
-            Assert.True(Process.WaitForExit(30000), Name & " did not end")
+            Running.StandardInput.BaseStream.Write(Bytes, 0, Bytes.Length)
+            Running.StandardInput.Close()
+            Dim Output = Running.StandardOutput.ReadToEnd()
+            Assert.True(Running.WaitForExit(30000), Name & " did not end")
             Return Output
         End Using
     End Function
