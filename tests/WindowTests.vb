@@ -15,9 +15,12 @@ Public Class WindowTests
     Public Sub RendezButtonFillsBothLabels(FormType As Type, ButtonName As String)
         Using Window = CType(Activator.CreateInstance(FormType), Form)
             Window.Show()
-            CType(Window.Controls(ButtonName), Button).PerformClick()
-            Assert.Equal(String.Join(vbCrLf, {"Eredeti névsor:"}.Concat(Original)), Window.Controls("EredetiKi").Text)
-            Assert.Equal(String.Join(vbCrLf, {"Rendezett névsor:"}.Concat(Sorted)), Window.Controls("RendezettKi").Text)
+            ' A second click shows the same lists: sorting leaves the original order in place.
+            For Click = 1 To 2
+                CType(Window.Controls(ButtonName), Button).PerformClick()
+                Assert.Equal(String.Join(vbCrLf, {"Eredeti névsor:"}.Concat(Original)), Window.Controls("EredetiKi").Text)
+                Assert.Equal(String.Join(vbCrLf, {"Rendezett névsor:"}.Concat(Sorted)), Window.Controls("RendezettKi").Text)
+            Next
         End Using
     End Sub
 

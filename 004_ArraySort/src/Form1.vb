@@ -12,12 +12,13 @@ Public Class Form1
         For I = 1 To N
             EredetiKi.Text &= vbCrLf & Név(I)
         Next I
-        ' Sorts Név in place. The empty string sorts first, so it stays at index 0, and both loops
-        ' from 1 skip it.
-        Array.Sort(Név)                         'A rendezés utasítása itt kezdődik
+        ' Sorts a copy, so Név keeps its original order for the next click. The empty string sorts
+        ' first, so it stays at index 0, and both loops from 1 skip it.
+        Dim Rendezett() As String = CType(Név.Clone(), String())
+        Array.Sort(Rendezett)                   'A rendezés utasítása itt kezdődik
         RendezettKi.Text = "Rendezett névsor:"
         For I = 1 To N
-            RendezettKi.Text &= vbCrLf & Név(I)
+            RendezettKi.Text &= vbCrLf & Rendezett(I)
         Next I
     End Sub
 

@@ -13,22 +13,24 @@ Public Class Form1
         For I = 1 To N
             EredetiKi.Text &= vbCrLf & Név(I)
         Next
+        ' Sorts a copy, so Név keeps its original order for the next click.
+        Dim Rendezett() As String = CType(Név.Clone(), String())
         For K = 2 To N
-            Újnév = Név(K)
+            Újnév = Rendezett(K)
             I = 1
-            ' Option Compare Text makes this ignore case. And has no short-circuit, so Név(I) is
-            ' also read at I = K, still in bounds.
-            While I <= K - 1 And Név(I) <= Újnév
+            ' Option Compare Text makes this ignore case. And has no short-circuit, so Rendezett(I)
+            ' is also read at I = K, still in bounds.
+            While I <= K - 1 And Rendezett(I) <= Újnév
                 I += 1
             End While
             For J = K - 1 To I Step -1
-                Név(J + 1) = Név(J)
+                Rendezett(J + 1) = Rendezett(J)
             Next
-            Név(I) = Újnév
+            Rendezett(I) = Újnév
         Next
         RendezettKi.Text = "Rendezett névsor:"
         For I = 1 To N
-            RendezettKi.Text &= vbCrLf & Név(I)
+            RendezettKi.Text &= vbCrLf & Rendezett(I)
         Next
     End Sub
 
