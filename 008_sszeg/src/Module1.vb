@@ -16,7 +16,7 @@ Module Module1
             Szám = CSng(Beolvas)
             Összeg = Összeg + Szám
         End While
-        Console.WriteLine("A számok összege: " & CStr(Összeg))
+        Console.WriteLine("A számok összege: " & Összeg)
         Console.ReadLine()
 
     End Sub

@@ -10,7 +10,7 @@ Module Module1
         For I = 1 To Körzetszám.GetUpperBound(0)
             If Körzetszám(I) = 30 Then Darab += 1
         Next I
-        Console.WriteLine("A 30-as körzetek száma: " & CStr(Darab))
+        Console.WriteLine("A 30-as körzetek száma: " & Darab)
         Console.ReadLine()
     End Sub
 End Module
